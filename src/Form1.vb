@@ -268,9 +268,9 @@ Public Class Form1
             ' FileDoc is set only while TextBox3 is enabled, which means TextBox2 is not empty.
             ' Otherwise it stays Nothing.
             If TextBox3.Enabled = True And TextBox3.Text = "" Then
-                FileDoc = TextBox4.Text & "\" & TextBox1.Text & "." & TextBox2.Text
+                FileDoc = TextBox4.Text & Path.DirectorySeparatorChar & TextBox1.Text & "." & TextBox2.Text
             ElseIf TextBox3.Enabled = True Then
-                FileDoc = TextBox4.Text & "\" & TextBox1.Text & "." & TextBox2.Text & "." & TextBox3.Text
+                FileDoc = TextBox4.Text & Path.DirectorySeparatorChar & TextBox1.Text & "." & TextBox2.Text & "." & TextBox3.Text
             End If
 
             ' Name, folder and first extension must all be non-empty before anything is created.
@@ -602,9 +602,9 @@ print_box.cancel.error('Kullanılan Sürüm Çok Eski Lütfen Güncelleyerek tek
         ' Numbered names append the counter directly to the base name. For example, name "a",
         ' extension "txt" and Value 3 give a2.txt, a3.txt and a4.txt.
         If TextBox3.Enabled = True And TextBox3.Text = "" Then
-            FileDoc = TextBox4.Text & "\" & TextBox1.Text & MakroT.Interval & "." & TextBox2.Text
+            FileDoc = TextBox4.Text & Path.DirectorySeparatorChar & TextBox1.Text & MakroT.Interval & "." & TextBox2.Text
         ElseIf TextBox3.Enabled = True Then
-            FileDoc = TextBox4.Text & "\" & TextBox1.Text & MakroT.Interval & "." & TextBox2.Text & "." & TextBox3.Text
+            FileDoc = TextBox4.Text & Path.DirectorySeparatorChar & TextBox1.Text & MakroT.Interval & "." & TextBox2.Text & "." & TextBox3.Text
         End If
 
         ' The stop check comes before creation. Ticks 2 to Value+1 each make one file, so Value
@@ -696,9 +696,9 @@ print_box.cancel.error('Kullanılan Sürüm Çok Eski Lütfen Güncelleyerek tek
             MSI = "x"
         End If
         If TextBox3.Enabled = True And TextBox3.Text = "" Then
-            FileDoc = TextBox4.Text & "\" & TextBox1.Text & MSI & "." & TextBox2.Text
+            FileDoc = TextBox4.Text & Path.DirectorySeparatorChar & TextBox1.Text & MSI & "." & TextBox2.Text
         ElseIf TextBox3.Enabled = True Then
-            FileDoc = TextBox4.Text & "\" & TextBox1.Text & MSI & "." & TextBox2.Text & "." & TextBox3.Text
+            FileDoc = TextBox4.Text & Path.DirectorySeparatorChar & TextBox1.Text & MSI & "." & TextBox2.Text & "." & TextBox3.Text
         End If
 
         ' With Value 26 the last file uses Interval 27 ("x") and the timer stops at 28.
