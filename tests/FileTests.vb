@@ -16,6 +16,13 @@ Public Class FileTests
         Return frm
     End Function
 
+    ''' <summary>Opens the batch panel (Makroyu Aç) in the given mode with the given amount.</summary>
+    Private Shared Sub Batch(frm As Form1, mode As RadioButton, amount As Decimal)
+        frm.Makro.Checked = True
+        mode.Checked = True
+        frm.NumericUpDown1.Value = amount
+    End Sub
+
     Private Function Created() As String()
         Return Directory.GetFiles(Out).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(f) f).ToArray()
     End Function
@@ -44,9 +51,7 @@ Public Class FileTests
     <Fact>
     Public Sub NumberedBatchCreatesTheFilesThenShowsTheSuccess()
         Dim frm = Ready("a")
-        frm.Makro.Checked = True
-        frm.Sayili.Checked = True
-        frm.NumericUpDown1.Value = 3
+        Batch(frm, frm.Sayili, 3)
 
         Dim shown = Captions(Sub()
                                  frm.Button2.PerformClick()
@@ -60,9 +65,7 @@ Public Class FileTests
     <Fact>
     Public Sub NumberedBatchAboveTheLimitShowsTheError()
         Dim frm = Ready("a")
-        frm.Makro.Checked = True
-        frm.Sayili.Checked = True
-        frm.NumericUpDown1.Value = Integer.Parse(frm.Label8.Text.Split(" "c).Last()) + 1
+        Batch(frm, frm.Sayili, Integer.Parse(frm.Label8.Text.Split(" "c).Last()) + 1)
 
         Assert.Equal({"HATA!"}, Captions(Sub() frm.Button2.PerformClick()))
         Assert.False(frm.MakroT.Enabled)
@@ -72,9 +75,7 @@ Public Class FileTests
     <Fact>
     Public Sub LetteredBatchCreatesTheFilesThenClosesWhenTicked()
         Dim frm = Ready("a")
-        frm.Makro.Checked = True
-        frm.Harfli.Checked = True
-        frm.NumericUpDown1.Value = 3
+        Batch(frm, frm.Harfli, 3)
         frm.CheckBox1.Checked = True
 
         Dim shown = Captions(Sub()
@@ -90,9 +91,7 @@ Public Class FileTests
     <Fact>
     Public Sub LetteredBatchAbove26ShowsTheError()
         Dim frm = Ready("a")
-        frm.Makro.Checked = True
-        frm.Harfli.Checked = True
-        frm.NumericUpDown1.Value = 27
+        Batch(frm, frm.Harfli, 27)
 
         Assert.Equal({"HATA!"}, Captions(Sub() frm.Button2.PerformClick()))
         Assert.False(frm.MakroH.Enabled)

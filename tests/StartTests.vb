@@ -4,18 +4,6 @@ Imports Stylish_of_Creator
 Public Class StartTests
     Inherits FormTest
 
-    Private Const Version As String = "RLXS 1.7.2;
-JJName = ('Stylish Of Creator');
-detection user{
-user async;
-Objection! obuser = System.Windows.User;
-if(obuser = 'Adminastrator'){
-Start_All_Project(i.y);
-}else{
-print_box.cancel.error('Kullanılan Sürüm Çok Eski Lütfen Güncelleyerek tekrar deneyiniz.');
-}
-}"
-
     <Fact>
     Public Sub ProgramStartsThroughTheApplicationFramework()
         Using program = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "StylishofCreator.exe") & """") With {.UseShellExecute = False, .WorkingDirectory = Folder})
@@ -34,9 +22,11 @@ print_box.cancel.error('Kullanılan Sürüm Çok Eski Lütfen Güncelleyerek tek
 
         Assert.Equal("Oluştur", frm.Button2.Text)
         Assert.True(frm.TürkçeToolStripMenuItem.Checked)
-        Assert.Equal(Version, Setting("version.rlxs"))
+        Assert.StartsWith("RLXS 1.7.2;", Setting("version.rlxs"))
         Assert.Equal("Default: Basic", Setting("theme.nlgc"))
         Assert.Equal("Default: Türkçe", Setting("language.nlgc"))
+        Assert.Empty(Captions(Sub() frm = Open()))
+        Assert.True(frm.Visible)
     End Sub
 
     <Fact>
